@@ -23,7 +23,7 @@ Public Class Main
         ' 544. Without "//", mdid keeps its earlier value.
         If varModelID.LastIndexOf("//") > -1 Then mdid = varModelID.Substring(varModelID.LastIndexOf("//") + 2)
         ' A result of 1 means failure.
-        If (CreateParkedCar((ScriptName.Text & ".cs"), Convert.ToSingle(posx.Text), Convert.ToSingle(posy.Text), Convert.ToSingle(posz.Text), Convert.ToSingle(angle.Text), Convert.ToInt32(mdid), Convert.ToInt32(colour1.Text), Convert.ToInt32(colour2.Text), Convert.ToInt32(fspawn.Value), CInt(alarm.Value), Convert.ToInt32(doorlock.Value), 1, 1)) = 1 Then
+        If (CreateParkedCar((ScriptName.Text & ".cs"), Convert.ToSingle(posx.Text), Convert.ToSingle(posy.Text), Convert.ToSingle(posz.Text), Convert.ToSingle(angle.Text), Convert.ToInt32(mdid), Convert.ToInt32(colour1.Text), Convert.ToInt32(colour2.Text), Convert.ToInt32(fspawn.Value), Convert.ToInt32(alarm.Value), Convert.ToInt32(doorlock.Value), 1, 1)) = 1 Then
             DevComponents.DotNetBar.MessageBoxEx.Show(Errormsg, "Erro", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End If
 
