@@ -20,8 +20,8 @@ Public Class Main
         If ModelID.Text = Nothing Then ModelID.SelectedIndex = 1
         Dim varModelID As String = ModelID.Text
         ' The model ID is the text after the last "//", so "Fire Truck//(with ladder)//544" gives
-        ' 544. Without "//", mdid keeps its earlier value.
-        If varModelID.LastIndexOf("//") > -1 Then mdid = varModelID.Substring(varModelID.LastIndexOf("//") + 2)
+        ' 544. Without "//", the text is the model ID itself.
+        If varModelID.LastIndexOf("//") > -1 Then mdid = varModelID.Substring(varModelID.LastIndexOf("//") + 2) Else mdid = varModelID
         ' A result of 1 means failure.
         If (CreateParkedCar((ScriptName.Text & ".cs"), Convert.ToSingle(posx.Text), Convert.ToSingle(posy.Text), Convert.ToSingle(posz.Text), Convert.ToSingle(angle.Text), Convert.ToInt32(mdid), Convert.ToInt32(colour1.Text), Convert.ToInt32(colour2.Text), Convert.ToInt32(fspawn.Value), Convert.ToInt32(alarm.Value), Convert.ToInt32(doorlock.Value), 1, 1)) = 1 Then
             DevComponents.DotNetBar.MessageBoxEx.Show(Errormsg, "Erro", MessageBoxButtons.OK, MessageBoxIcon.Error)

@@ -82,6 +82,10 @@ Public Class MainTests
         Click("GeraScrpt")
         Assert.Equal("A4-03-09-46-69-72-65-54-72-75-00-4B-01-06-00-E8-1B-45-06-00-48-D0-C4-06-00-00-58-41-06-00-00-B4-42-" &
                      "01-20-02-00-00-04-06-04-01-04-01-04-01-04-00-04-01-04-01-03-00-00-4C-01-03-00-00-04-65-93-0A", Script("FireTruck.cs"))
+        ' A model typed without "//" is the model ID itself.
+        Field("ModelID").Text = "411"
+        Click("GeraScrpt")
+        Assert.Contains("-01-9B-01-00-00-", Script("FireTruck.cs"))
     End Sub
 
     <Fact>
