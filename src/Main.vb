@@ -9,13 +9,13 @@ Public Class Main
 
     Private Sub GeraScriptClick() Handles GeraScrpt.Click
         ' Empty fields get defaults first, so the conversions below never see blank text.
-        N(posx, "0.00")
-        N(posy, "0.00")
-        N(posz, "0.00")
-        N(angle, "0.00")
-        N(colour1, "0")
-        N(colour2, "0")
-        N(ScriptName, "NoName")
+        SetIfEmpty(posx, "0.00")
+        SetIfEmpty(posy, "0.00")
+        SetIfEmpty(posz, "0.00")
+        SetIfEmpty(angle, "0.00")
+        SetIfEmpty(colour1, "0")
+        SetIfEmpty(colour2, "0")
+        SetIfEmpty(ScriptName, "NoName")
         ' An empty selection falls back to item 1, "Bike//509".
         If ModelID.Text = Nothing Then ModelID.SelectedIndex = 1
         Dim varModelID As String = ModelID.Text
@@ -29,10 +29,10 @@ Public Class Main
 
 
     End Sub
-    Private Sub N(ByVal source As TextBox, Optional ByVal value As String = "0.00")
+    Private Sub SetIfEmpty(ByVal source As TextBox, Optional ByVal value As String = "0.00")
         If source.Text = Nothing Then source.Text = value
     End Sub
-    Private Sub InsertCoordsClICK() Handles InsertCoords.Click
+    Private Sub InsertCoords_Click() Handles InsertCoords.Click
         If IsGameStarted() Then
             Dim array(4) As Single
             Marshal.Copy(GetPlayerCoordinates(), array, 0, 4)
