@@ -3,7 +3,6 @@ Imports GTASA_PCG.TorsaRel.ImportedMethods
 
 Public Class Main
     Dim mdid As String
-    Dim pmodelid As String
     Dim Errormsg As String = "Aconteceu um erro ao criar a script."
 
 
@@ -61,7 +60,6 @@ Public Class Main
         End If
     End Sub
     Private Sub About() Handles ButtonX1.Click
-        Dim Writer As String = New String(CType("Feito por: Autor Um & Autor Dois" & vbNewLine & "http://www.projeto-um.example" & vbNewLine & "http://www.projeto-dois.example" & vbNewLine & "Grupo Exemplo: " & vbNewLine & "http://forum.example/", Char()))
-        DevComponents.DotNetBar.MessageBoxEx.Show(Writer, "About", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        DevComponents.DotNetBar.MessageBoxEx.Show("Feito por: Autor Um & Autor Dois" & vbNewLine & "http://www.projeto-um.example" & vbNewLine & "http://www.projeto-dois.example" & vbNewLine & "Grupo Exemplo: " & vbNewLine & "http://forum.example/", "About", MessageBoxButtons.OK, MessageBoxIcon.Information)
     End Sub
 End Class
